@@ -6,7 +6,9 @@ Public Class StartTests
         Using program = Process.Start("mono", $"""{exe}""")
             Try
                 Using search = Process.Start(New ProcessStartInfo("xdotool", "search --sync --onlyvisible --name ^Form1$") With {.UseShellExecute = False})
-                    Assert.True(search.WaitForExit(30000) AndAlso search.ExitCode = 0, "no window named Form1 opened")
+                    Dim ended = search.WaitForExit(30000)
+                    If Not ended Then search.Kill()
+                    Assert.True(ended AndAlso search.ExitCode = 0, "no window named Form1 opened")
                 End Using
             Finally
                 program.Kill()
