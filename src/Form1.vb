@@ -1,5 +1,3 @@
-Imports Cpu_info.DoomThemeEdited
-Imports System.Net.NetworkInformation
 Public Class Form1
     ''' <summary>
     ''' Values are read once at load and never refreshed, so the clock, clipboard and lock states go
