@@ -17,8 +17,8 @@ Public Class Form1
         DoomTextBox10.Text = My.Computer.Clipboard.GetText
         DoomTextBox11.Text = My.Computer.Clock.LocalTime
         DoomTextBox12.Text = My.Computer.FileSystem.CurrentDirectory
-        DoomTextBox13.Text = My.Computer.Keyboard.CapsLock
         ' Lock states appear as "True" or "False".
+        DoomTextBox13.Text = My.Computer.Keyboard.CapsLock
         DoomTextBox14.Text = My.Computer.Keyboard.NumLock
         DoomTextBox15.Text = My.Computer.Keyboard.ScrollLock
         DoomTextBox16.Text = My.Computer.Mouse.WheelExists
